@@ -172,7 +172,9 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        ' Mono gives each TextBox a menu of its own, which would hide the boxes' ContextMenuStrips.
+        txt_Uncompressed.ContextMenu = Nothing
+        txt_Compressed.ContextMenu = Nothing
     End Sub
 
     ''' <summary>

@@ -63,6 +63,7 @@ Public Class Form1Tests
         Using form = ShownForm1()
             For Each menu In {New Object() {form.txt_Uncompressed, form.txt_Compressed, form.ContextMenuStrip1}, New Object() {form.txt_Compressed, form.txt_Uncompressed, form.ContextMenuStrip2}}
                 Dim box As TextBox = menu(0), other As TextBox = menu(1), items As ToolStripItemCollection = menu(2).Items
+                Assert.Null(box.ContextMenu) 'a right click opens the strip, not Mono's own menu
                 box.Text = "own"
                 other.Text = "other"
                 items(3).PerformClick() 'Select all
