@@ -60,7 +60,7 @@ Public Class clsCompressedString
                     m_UnCompressed = m_Encoding.GetString(output.ToArray)
                 End Using
             Catch ex As Exception
-                m_UnCompressed = String.Empty
+                ' Not a text compressed with these settings: UnCompressed stays empty.
             End Try
         End Set
     End Property

@@ -53,7 +53,7 @@ Public Class CompressionTests
             Assert.Equal(Paragraph, RoundTrip(form, Paragraph))
             Assert.StartsWith("<COMPRESSED>", form.txt_Compressed.Text)
             Assert.EndsWith("</COMPRESSED>", form.txt_Compressed.Text)
-            ClickOn(form.chk_Use_Prefix_Suffix)
+            form.txt_Prefix.Text = "<OTHER_TEXT>"
             form.cmd_Decompress.PerformClick()
             Assert.Equal("", form.txt_Uncompressed.Text)
         End Using

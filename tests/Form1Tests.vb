@@ -61,8 +61,8 @@ Public Class Form1Tests
     <Fact>
     Sub ContextMenusActOnTheirOwnBox()
         Using form = ShownForm1()
-            For Each menu In {New Object() {form.txt_Uncompressed, form.txt_Compressed, form.ContextMenuStrip1}, New Object() {form.txt_Compressed, form.txt_Uncompressed, form.ContextMenuStrip2}}
-                Dim box As TextBox = menu(0), other As TextBox = menu(1), items As ToolStripItemCollection = menu(2).Items
+            For Each boxes In {New TextBox() {form.txt_Uncompressed, form.txt_Compressed}, New TextBox() {form.txt_Compressed, form.txt_Uncompressed}}
+                Dim box As TextBox = boxes(0), other As TextBox = boxes(1), items As ToolStripItemCollection = box.ContextMenuStrip.Items
                 Assert.Null(box.ContextMenu) 'a right click opens the strip, not Mono's own menu
                 box.Text = "own"
                 other.Text = "other"
