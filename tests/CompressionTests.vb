@@ -23,8 +23,7 @@ Public Class CompressionTests
         Using form = ShownForm1()
             RoundTrip(form, "plain text")
             Assert.Equal("10", form.txt_UnCompressed_Size.Text)
-            Dim utf8Compressed As Integer = CInt(form.txt_Compressed_Size.Text)
-            Assert.Equal(form.txt_Compressed.Text.Length, utf8Compressed)
+            Assert.Equal(form.txt_Compressed.Text.Length, CInt(form.txt_Compressed_Size.Text))
             form.cbo_Encoding.Text = "UTF-16"
             Assert.Equal("plain text", RoundTrip(form, "plain text"))
             Assert.Equal("20", form.txt_UnCompressed_Size.Text)
